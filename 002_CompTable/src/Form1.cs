@@ -615,7 +615,7 @@ namespace CompTable
 			{
 				// Each uint is copied into the unmanaged buffer at byte offset k * size, so entry
 				// k sits at 4k bytes and the card reads the values in table order.
-				Marshal.StructureToPtr(TableArray[k], (IntPtr) ( (int) pTableArray + k * size),false);
+				Marshal.StructureToPtr(TableArray[k], (IntPtr) ( (long) pTableArray + k * size),false);
 			}
 
 			//call build compare table function 
@@ -653,7 +653,7 @@ namespace CompTable
 			
 			int j;
 			for(j = 0; j < SpeedTableArray.Length; j++)
-				Marshal.StructureToPtr(SpeedTableArray[j], (IntPtr)((int)pSpeedTable + j * size), false);
+				Marshal.StructureToPtr(SpeedTableArray[j], (IntPtr)((long)pSpeedTable + j * size), false);
 			
 			//call build speed table function 
 			P1240.P1240BuildSpeedTable(Global.gCurrentBoard, 1, pSpeedTable , P_NUM );
@@ -684,7 +684,7 @@ namespace CompTable
 			UInt32 Count =0;
 			UInt32 LPCN_F = 0, ZSP_F =0 , ZSP_N =0 , ZSP_D = 0 ;
 			//Check current position
-			RetVal= P1240.P1240MotRdMultiReg (Global.gCurrentBoard, 15,257, ref  LPCN_F, ref   ZSP_F  , ref  ZSP_N  , ref  ZSP_D );
+			RetVal= P1240.P1240MotRdMutiReg (Global.gCurrentBoard, 15,257, ref  LPCN_F, ref   ZSP_F  , ref  ZSP_N  , ref  ZSP_D );
 
 			if(RetVal!=0)
 			{
