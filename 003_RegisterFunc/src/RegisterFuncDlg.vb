@@ -240,7 +240,7 @@ Public Class RegisterFuncDlg
         ' The deceleration reuses the AC box value, so it always equals the acceleration.
         ShowError(P1240SetDeceleration(CurrentBoard, 0, UInteger.Parse(textBox_AC.Text), 0))
 
-        ShowError(P1240MoveCircle(CurrentBoard, axis, 1, Integer.Parse(textBox_Center1.Text), Integer.Parse(textBox_Center2.Text)))
+        ShowError(P1240MoveCircle(CurrentBoard, axis, If(checkBox_CCW.Checked, 1, 0), Integer.Parse(textBox_Center1.Text), Integer.Parse(textBox_Center2.Text)))
 
         ' This flag makes Timer1_Tick read speed and acceleration from registers &H105 and &H106
         ' instead of scaling them.
