@@ -658,9 +658,10 @@ int P1240StartContiDrive(unsigned char board, unsigned char axes, unsigned char 
     return OK;
 }
 
+/* The buffer is the driver's, not the card's: ContinueDrive frees it after DevClose. */
 int P1240FreeContiBuf(unsigned char board) {
-    int r = enter(board);
-    if (r) return r;
+    if (board > 15) return ERR_BOARD;
+    if (!boards[board].buf) return ERR_PARAM;
     free(boards[board].buf);
     boards[board].buf = NULL;
     boards[board].buf_n = 0;
