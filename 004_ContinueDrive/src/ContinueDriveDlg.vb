@@ -57,7 +57,7 @@ Public Class ContinueDriveDlg
             End If
 
             'Enables the continue drive and clearing the buffer .
-            ErrCode = P1240InitialContiBuf(0, UInteger.Parse(10))
+            ErrCode = P1240InitialContiBuf(CurrentBoard, UInteger.Parse(10))
             If ErrCode <> 0 Then
                 ShowError(ErrCode)
             End If
@@ -101,7 +101,7 @@ Public Class ContinueDriveDlg
         CurrentBoard = 16
         comb_SelectBoard.SelectedIndex = 16
 
-        ErrCode = P1240FreeContiBuf(0)
+        ErrCode = P1240FreeContiBuf(gCurrentBoard)
         If ErrCode <> 0 Then
             ShowError(ErrCode)
         End If
@@ -140,7 +140,7 @@ Public Class ContinueDriveDlg
         End Select
 
         'Set the continue drive data on board.
-        ErrCode = P1240SetContiData(0, ContiDriveBuf, UInteger.Parse(iCount))
+        ErrCode = P1240SetContiData(CurrentBoard, ContiDriveBuf, UInteger.Parse(iCount))
         If ErrCode <> 0 Then
             ShowError(ErrCode)
             Exit Sub
