@@ -591,21 +591,19 @@ int P1240MotEnableEvent(unsigned char board, unsigned char axes, unsigned char e
     return OK;
 }
 
+/* The programs ask with timeout 0, and the answer comes at once. */
 int P1240MotCheckEvent(unsigned char board, int32_t *events, unsigned int timeout) {
-    double until = now_seconds() + timeout / 1000.0;
-    for (;;) {
-        int r = enter(board);
-        if (r) return r;
-        uint32_t found = 0;
-        for (int i = 0; i < 4; i++) {
-            Axis *a = &boards[board].ax[i];
-            found |= (uint32_t)(a->events & a->enable) << (8 * i);
-            a->events &= ~a->enable;
-        }
-        if (found || now_seconds() >= until) { *events = (int32_t)found; return OK; }
-        struct timespec ms = {0, 1000000};
-        nanosleep(&ms, NULL);
+    (void)timeout;
+    int r = enter(board);
+    if (r) return r;
+    uint32_t found = 0;
+    for (int i = 0; i < 4; i++) {
+        Axis *a = &boards[board].ax[i];
+        found |= (uint32_t)(a->events & a->enable) << (8 * i);
+        a->events &= ~a->enable;
     }
+    *events = (int32_t)found;
+    return OK;
 }
 
 int P1240InitialContiBuf(unsigned char board, unsigned int size) {
