@@ -361,7 +361,7 @@ Public Class BasicDriveDlg
 
         byDirect = &H1  ' CCW direction
 
-        ErrCode = P1240MotCmove(CurrentBoard, byAxis, byAxis Or &HFF)
+        ErrCode = P1240MotCmove(CurrentBoard, byAxis, byDirect)
         If ErrCode <> 0 Then
             ShowError(ErrCode)
         End If

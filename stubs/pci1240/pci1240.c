@@ -402,10 +402,11 @@ int P1240MotCmove(unsigned char board, unsigned char axes, unsigned char directi
     if (r) return r;
     Board *b = &boards[board];
     if ((r = motion_axes(b, axes, 1, 4))) return r;
+    if (direction > 1) return ERR_PARAM;
     for (int i = 0; i < 4; i++) {
         if (!(axes >> i & 1)) continue;
         Seg *g = start_job(b, 1 << i, 1, 1)->seg;
-        g->u[0] = (direction >> i & 1) ? -1 : 1;
+        g->u[0] = direction ? -1 : 1;
         g->len = INFINITY;
     }
     return OK;
