@@ -40,7 +40,8 @@ Public Class RegisterFuncDlg
         Dim lRet As Long
         Dim lsErrStrMsg As String
 
-        CurrentBoard = Me.Comb_BoardSel.SelectedIndex
+        ' No selection (-1) counts as the "None" entry.
+        CurrentBoard = If(Me.Comb_BoardSel.SelectedIndex < 0, 16, Me.Comb_BoardSel.SelectedIndex)
         ' Indexes 0 to 15 are boards. Index 16 is the "None" entry, which opens nothing.
         If (CurrentBoard >= 0) And (CurrentBoard < 16) Then
             lRet = P1240MotDevOpen(CurrentBoard)
@@ -72,6 +73,7 @@ Public Class RegisterFuncDlg
         Else
             lsErrStrMsg = "None any board selected"
             lRet = MsgBox(lsErrStrMsg, 0, "PCI-1240 Message")
+            Exit Sub
         End If
 
         'before move , setup the parameters.
@@ -82,7 +84,7 @@ Public Class RegisterFuncDlg
         Dim Lvl As Integer
         Lvl = 8000
 
-        ' These calls run even when the open fails or no board is selected.
+        ' These calls run only on the board just opened.
         lRet = P1240MotAxisParaSet(CurrentBoard, 0, 0, MaxVel, Acc, Lvl, Jar, Dec)
 
         If lRet <> 0 Then
@@ -282,9 +284,9 @@ Public Class RegisterFuncDlg
         ' !! Can not be read for PCI-1240.
         ShowError(P1240GetSpeed(CurrentBoard, getaxis, lCurrentSpeed))
         ' VB "/" divides as Double and the product is rounded back into an Integer. For example,
-        ' raw 8 with lRegData 8000 gives a factor of 1000, so 8000 is shown. With lRegData 0 the
-        ' factor is infinite and the conversion to Integer throws OverflowException.
-        lCurrentSpeed = lCurrentSpeed * (8000000 / lRegData)
+        ' raw 8 with lRegData 8000 gives a factor of 1000, so 8000 is shown. With lRegData 0 (the
+        ' read failed) the factor would be infinite, so the raw value is kept.
+        If lRegData <> 0 Then lCurrentSpeed = lCurrentSpeed * (8000000 / lRegData)
         If isIpoMotion Then
             ' During an interpolated move, the raw register value replaces the scaled speed
             ' computed above.
@@ -299,7 +301,7 @@ Public Class RegisterFuncDlg
         ' multiplication by 125 is checked Integer arithmetic, so raw values above about 17
         ' million overflow.
         lCurrentAccel = lCurrentAccel * 125
-        lCurrentAccel = lCurrentAccel * (8000000 / lRegData)
+        If lRegData <> 0 Then lCurrentAccel = lCurrentAccel * (8000000 / lRegData)
         If isIpoMotion Then
             ShowError(P1240MotRdReg(CurrentBoard, getaxis, UShort.Parse(&H106), lCurrentAccel))
         End If
@@ -336,10 +338,11 @@ Public Class RegisterFuncDlg
 
     'Check user input for every text input box
     Private Function CheckInput() As Boolean
-        ' All seven boxes are checked on every move, the circle centres included. The first box
-        ' that fails receives focus and the check stops there.
+        ' All seven boxes are checked on every move, the circle centres included. The four speed
+        ' boxes take no negative value, as the moves parse them unsigned. The first box that fails
+        ' receives focus and the check stops there.
         Try
-            Int32.Parse(textBox_SV.Text)
+            UInt32.Parse(textBox_SV.Text)
         Catch ex As Exception
             MessageBox.Show("Please input an Integer", "RegisterFunc")
             textBox_SV.Focus()
@@ -347,7 +350,7 @@ Public Class RegisterFuncDlg
             Return False
         End Try
         Try
-            Int32.Parse(textBox_DV.Text)
+            UInt32.Parse(textBox_DV.Text)
         Catch ex As Exception
             MessageBox.Show("Please input an Integer", "RegisterFunc")
             textBox_DV.Focus()
@@ -355,7 +358,7 @@ Public Class RegisterFuncDlg
             Return False
         End Try
         Try
-            Int32.Parse(textBox_AC.Text)
+            UInt32.Parse(textBox_AC.Text)
         Catch ex As Exception
             MessageBox.Show("Please input an Integer", "RegisterFunc")
             textBox_AC.Focus()
@@ -363,7 +366,7 @@ Public Class RegisterFuncDlg
             Return False
         End Try
         Try
-            Int32.Parse(textBox_AK.Text)
+            UInt32.Parse(textBox_AK.Text)
         Catch ex As Exception
             MessageBox.Show("Please input an Integer", "RegisterFunc")
             textBox_AK.Focus()

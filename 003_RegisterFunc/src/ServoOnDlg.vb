@@ -29,9 +29,8 @@ Public Class ServoOnDlg
             If (combo_XAxis.SelectedIndex = 0) Then
                 RegValue(0) = RegValue(0) Or 4
             Else
-                ' Mask 11 keeps only bits 0, 1 and 3, so higher bits are cleared too: 0x1F And 11
-                ' = 11.
-                RegValue(0) = RegValue(0) And 11
+                ' Mask 251 clears only bit 2 and keeps the other output bits: 0x1F And 251 = 0x1B.
+                RegValue(0) = RegValue(0) And 251
             End If
 
             ' Byte.Parse throws if the value exceeds 255. A failed write is reported, but the
@@ -52,7 +51,7 @@ Public Class ServoOnDlg
             If (combo_YAxis.SelectedIndex = 0) Then
                 RegValue(1) = RegValue(1) Or 4
             Else
-                RegValue(1) = RegValue(1) And 11
+                RegValue(1) = RegValue(1) And 251
             End If
 
             Err = P1240MotDO(gCurrentBoard, 2, Byte.Parse(RegValue(1)))
@@ -71,7 +70,7 @@ Public Class ServoOnDlg
             If (combo_ZAxis.SelectedIndex = 0) Then
                 RegValue(2) = RegValue(2) Or 4
             Else
-                RegValue(2) = RegValue(2) And 11
+                RegValue(2) = RegValue(2) And 251
             End If
 
             Err = P1240MotDO(gCurrentBoard, 4, Byte.Parse(RegValue(2)))
@@ -89,7 +88,7 @@ Public Class ServoOnDlg
             If (combo_UAxis.SelectedIndex = 0) Then
                 RegValue(3) = RegValue(3) Or 4
             Else
-                RegValue(3) = RegValue(3) And 11
+                RegValue(3) = RegValue(3) And 251
             End If
 
             Err = P1240MotDO(gCurrentBoard, 8, Byte.Parse(RegValue(3)))

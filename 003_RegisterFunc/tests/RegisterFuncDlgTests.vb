@@ -27,12 +27,14 @@ Public Class RegisterFuncDlgTests
 
     <Fact>
     Public Sub OpenBoard_EnablesTheMoves_AndNoneOpensNothing()
-        Dlg.Comb_BoardSel.SelectedIndex = 16
-        Dlg.btn_OpenBoard.PerformClick()
-        Assert.Equal("None any board selected", Boxes.Texts.First())
+        For Each Index In {-1, 16}
+            Dlg.Comb_BoardSel.SelectedIndex = Index
+            Dlg.btn_OpenBoard.PerformClick()
+            Assert.Equal("None any board selected", Boxes.Texts.First())
+            Boxes.Texts.Clear()
+        Next
         Assert.False(Dlg.btn_MoveIns.Enabled)
 
-        Boxes.Texts.Clear()
         OpenBoard0()
         Assert.Equal({"Board  0 Open Successfully"}, Boxes.Texts)
         Assert.True(Dlg.btn_MoveIns.Enabled And Dlg.btn_MoveCircle.Enabled And Dlg.btn_Stop.Enabled And Dlg.btn_CloseBoard.Enabled)
@@ -66,6 +68,13 @@ Public Class RegisterFuncDlgTests
         Assert.Same(Dlg.textBox_DV, Dlg.ActiveControl)
         MessageBoxes.Pump(300)
         Assert.Equal(0, Logical())
+
+        Dlg.textBox_DV.Text = "8000"
+        Dlg.textBox_AC.Text = "-1"
+        Dlg.btn_MoveIns.PerformClick()
+        Assert.Equal("Please input an Integer", Boxes.Texts.Last())
+        Assert.Same(Dlg.textBox_AC, Dlg.ActiveControl)
+        Dlg.textBox_AC.Text = "60000"
 
         Dlg.textBox_DV.Text = "9000"
         Dlg.btn_MoveIns.PerformClick()

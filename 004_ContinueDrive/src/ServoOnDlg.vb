@@ -28,9 +28,8 @@ Public Class ServoOnDlg
             If combo_XAxis.SelectedIndex = 0 Then
                 ai_Data(0) = ai_Data(0) Or &H4
             Else
-                ' &HB keeps bits 0, 1 and 3 and clears the servo-enable bit 2; every bit above 3
-                ' also becomes 0.
-                ai_Data(0) = ai_Data(0) And &HB
+                ' &HFB clears only the servo-enable bit 2 and keeps the other output bits.
+                ai_Data(0) = ai_Data(0) And &HFB
             End If
 
             ' Byte.Parse throws unless the value lies in 0 to 255.
@@ -50,7 +49,7 @@ Public Class ServoOnDlg
             If combo_YAxis.SelectedIndex = 0 Then
                 ai_Data(1) = ai_Data(1) Or &H4
             Else
-                ai_Data(1) = ai_Data(1) And &HB
+                ai_Data(1) = ai_Data(1) And &HFB
             End If
 
             i_Return = P1240MotDO(gCurrentBoard, 2, Byte.Parse(ai_Data(1)))
@@ -69,7 +68,7 @@ Public Class ServoOnDlg
             If combo_ZAxis.SelectedIndex = 0 Then
                 ai_Data(2) = ai_Data(2) Or &H4
             Else
-                ai_Data(2) = ai_Data(2) And &HB
+                ai_Data(2) = ai_Data(2) And &HFB
             End If
 
             i_Return = P1240MotDO(gCurrentBoard, 4, Byte.Parse(ai_Data(2)))
@@ -88,7 +87,7 @@ Public Class ServoOnDlg
             If combo_UAxis.SelectedIndex = 0 Then
                 ai_Data(3) = ai_Data(3) Or &H4
             Else
-                ai_Data(3) = ai_Data(3) And &HB
+                ai_Data(3) = ai_Data(3) And &HFB
             End If
 
             i_Return = P1240MotDO(gCurrentBoard, 8, Byte.Parse(ai_Data(3)))
