@@ -22,8 +22,9 @@ Public Class ContinueDriveDlg
         Dim PresetNeg As Integer = 20000
 
         'Open the selected board
-        CurrentBoard = comb_SelectBoard.SelectedIndex
-        ' Index 16 is the "None" item, so it falls through to the message below.
+        CurrentBoard = If(comb_SelectBoard.SelectedIndex < 0, 16, comb_SelectBoard.SelectedIndex)
+        ' Index 16 is the "None" item, and no selection (-1) counts as it, so both fall through to
+        ' the message below.
         If CurrentBoard >= 0 And CurrentBoard < 16 Then
 
             ErrCode = P1240MotDevOpen(CurrentBoard)
@@ -119,13 +120,12 @@ Public Class ContinueDriveDlg
     Private Sub MySetContiData(ByVal End1 As Integer, ByVal End2 As Integer, ByVal End3 As Integer, ByVal Cen1 As Integer, ByVal Cen2 As Integer, ByVal iCmd As Integer, ByVal iCount As Integer)
         Dim ContiDriveBuf As MotMoveBuffer
 
-        ' UInteger.Parse rejects negative values with an OverflowException, so a negative
-        ' coordinate aborts before this segment reaches the board.
-        ContiDriveBuf.dwEndPoint_ax1 = UInteger.Parse(End1)
-        ContiDriveBuf.dwEndPoint_ax2 = UInteger.Parse(End2)
-        ContiDriveBuf.dwEndPoint_ax3 = UInteger.Parse(End3)
-        ContiDriveBuf.dwCenPoint_ax1 = UInteger.Parse(Cen1)
-        ContiDriveBuf.dwCenPoint_ax2 = UInteger.Parse(Cen2)
+        ' Each coordinate goes into its 32-bit word as it is, a negative one in two's complement.
+        ContiDriveBuf.dwEndPoint_ax1 = CUInt(End1 And &HFFFFFFFFL)
+        ContiDriveBuf.dwEndPoint_ax2 = CUInt(End2 And &HFFFFFFFFL)
+        ContiDriveBuf.dwEndPoint_ax3 = CUInt(End3 And &HFFFFFFFFL)
+        ContiDriveBuf.dwCenPoint_ax1 = CUInt(Cen1 And &HFFFFFFFFL)
+        ContiDriveBuf.dwCenPoint_ax2 = CUInt(Cen2 And &HFFFFFFFFL)
         ' iCmd is the combo's SelectedIndex, so these cases follow the item order L2, L3, Acw,
         ' Accw. Any other index leaves wCommand unassigned.
         Select Case iCmd

@@ -36,8 +36,9 @@ Public Class ContinueDriveDlgTests
 
     <Fact>
     Public Sub OpenBoard_EnablesTheDrive_AndNoneOpensNothing()
+        OpenBoard(-1)
         OpenBoard(16)
-        Assert.Equal({"None any board selected"}, Boxes.Texts)
+        Assert.Equal({"None any board selected", "None any board selected"}, Boxes.Texts)
         Assert.False(Dlg.btn_Start.Enabled)
 
         OpenBoard(0)
@@ -78,6 +79,16 @@ Public Class ContinueDriveDlgTests
                                          End Function))
         Assert.InRange(HighestY, 500, 1000)
         Assert.Equal(0, LowestY)
+    End Sub
+
+    <Fact>
+    Public Sub Start_TakesNegativeCoordinates()
+        OpenBoard(0)
+        CheckAxes(True, True)
+        Dlg.textBox_P1E1.Text = "-3000"
+        Dlg.textBox_P1E2.Text = "-2000"
+        Dlg.btn_Start.PerformClick()
+        Assert.True(MessageBoxes.WaitFor(Function() X() = 2000 And Y() = 3000))
     End Sub
 
     <Fact>
