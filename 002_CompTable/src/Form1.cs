@@ -608,7 +608,9 @@ namespace CompTable
 
 			//define table array
 			int size = Marshal.SizeOf(typeof(uint));
-			// This holds 4 * 1000 = 4000 bytes. A new block is allocated on every click.
+			// This holds 4 * 1000 = 4000 bytes. A new block is allocated on every click, and the
+			// block of the click before is freed first.
+			Marshal.FreeHGlobal(pTableArray);
 			pTableArray = Marshal.AllocHGlobal( size * TableArray.Length );
 		
 			for(int k = 0; k < TableArray.Length; k++)
@@ -649,6 +651,7 @@ namespace CompTable
 			int size = Marshal.SizeOf(typeof(P1240.MotSpeedTable ));
 			// The size comes from the marshalled layout of MotSpeedTable, so the per-entry stride
 			// matches what StructureToPtr writes.
+			Marshal.FreeHGlobal(pSpeedTable);
 			pSpeedTable = Marshal.AllocHGlobal( size * SpeedTableArray.Length );
 			
 			int j;
