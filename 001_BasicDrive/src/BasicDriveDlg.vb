@@ -86,8 +86,8 @@ Public Class BasicDriveDlg
 
             ' Set axes parameter
             ErrCode = P1240MotAxisParaSet(CurrentBoard, &H0, &H0, _
-                                          UInt32.Parse(dwMaxSV), UInt32.Parse(dwMaxDV), UInt32.Parse(dwSacRate), _
-                                          UInt32.Parse(dwMaxAC), UInt32.Parse(dwMaxDec))
+                                          dwMaxSV, dwMaxDV, dwSacRate, _
+                                          dwMaxAC, dwMaxDec)
             ' A failed parameter set is reported but does not close the board or undo the enabled
             ' controls.
             If ErrCode <> 0 Then
@@ -97,8 +97,8 @@ Public Class BasicDriveDlg
             ' &HF is the axis mask for all four axes, using the same bits as elsewhere: X=1, Y=2,
             ' Z=4, U=8.
             ErrCode = P1240MotAxisParaSet(CurrentBoard, &HF, &H0, _
-                                          UInt32.Parse(dwMaxSV), UInt32.Parse(dwMaxDV), UInt32.Parse(dwSacRate), _
-                                          UInt32.Parse(dwMaxAC), UInt32.Parse(dwMaxDec))
+                                          dwMaxSV, dwMaxDV, dwSacRate, _
+                                          dwMaxAC, dwMaxDec)
             If ErrCode <> 0 Then
                 ShowError(ErrCode)
             End If
@@ -111,19 +111,19 @@ Public Class BasicDriveDlg
             ' The boxes are updated only on a successful read. Otherwise they keep their earlier
             ' text.
             If ErrCode = 0 Then
-                textBox_XSV.Text = Integer.Parse(RegSV(0).ToString)
-                textBox_YSV.Text = Integer.Parse(RegSV(1).ToString)
-                textBox_ZSV.Text = Integer.Parse(RegSV(2).ToString)
-                textBox_USV.Text = Integer.Parse(RegSV(3).ToString)
+                textBox_XSV.Text = RegSV(0).ToString
+                textBox_YSV.Text = RegSV(1).ToString
+                textBox_ZSV.Text = RegSV(2).ToString
+                textBox_USV.Text = RegSV(3).ToString
             End If
 
             ' Axes X, Y, Z, U DV '
             ErrCode = P1240MotRdMutiReg(CurrentBoard, &HF, &H302, RegDV(0), RegDV(1), RegDV(2), RegDV(3))
             If ErrCode = 0 Then
-                textBox_XDV.Text = Integer.Parse(RegDV(0).ToString)
-                textBox_YDV.Text = Integer.Parse(RegDV(1).ToString)
-                textBox_ZDV.Text = Integer.Parse(RegDV(2).ToString)
-                textBox_UDV.Text = Integer.Parse(RegDV(3).ToString)
+                textBox_XDV.Text = RegDV(0).ToString
+                textBox_YDV.Text = RegDV(1).ToString
+                textBox_ZDV.Text = RegDV(2).ToString
+                textBox_UDV.Text = RegDV(3).ToString
             End If
         Else   '    IF CurrentBoard >= 0 And CurrentBoard < 16 THEN
             ErrMsg = "None any board selected"

@@ -272,7 +272,7 @@ Public Class RegisterFuncDlg
         ' The axis parameter can be coded by follow rule:
         ' Every bit stands for one axis,so the axis can combine
         ' multi-axis like 0x3 stands for x-axis and y-axis
-        ShowError(P1240MotRdReg(CurrentBoard, getaxis, UShort.Parse(&H300), lRegData))
+        ShowError(P1240MotRdReg(CurrentBoard, getaxis, &H300, lRegData))
         ShowError(P1240GetDriverState(CurrentBoard, getaxis, lState))
         ' Option Strict is off, so the Integer is converted to text implicitly.
         textBox_Drving.Text = lState
@@ -290,7 +290,7 @@ Public Class RegisterFuncDlg
         If isIpoMotion Then
             ' During an interpolated move, the raw register value replaces the scaled speed
             ' computed above.
-            ShowError(P1240MotRdReg(CurrentBoard, getaxis, UShort.Parse(&H105), lCurrentSpeed))
+            ShowError(P1240MotRdReg(CurrentBoard, getaxis, &H105, lCurrentSpeed))
         End If
         textBox_Speed.Text = lCurrentSpeed
 
@@ -303,7 +303,7 @@ Public Class RegisterFuncDlg
         lCurrentAccel = lCurrentAccel * 125
         If lRegData <> 0 Then lCurrentAccel = lCurrentAccel * (8000000 / lRegData)
         If isIpoMotion Then
-            ShowError(P1240MotRdReg(CurrentBoard, getaxis, UShort.Parse(&H106), lCurrentAccel))
+            ShowError(P1240MotRdReg(CurrentBoard, getaxis, &H106, lCurrentAccel))
         End If
         textBox_Accel.Text = lCurrentAccel
 

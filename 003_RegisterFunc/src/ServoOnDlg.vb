@@ -20,7 +20,7 @@ Public Class ServoOnDlg
         If (checkBox_XAxis.Checked) Then
             ' Axis masks 1, 2, 4 and 8 select one axis each. A failed read exits with the dialog
             ' still open and skips all later axes.
-            Err = P1240MotRdReg(gCurrentBoard, 1, UShort.Parse(534), RegValue(0))
+            Err = P1240MotRdReg(gCurrentBoard, 1, 534, RegValue(0))
             If (Err <> 0) Then
                 Call ShowError(Err)
                 Exit Sub
@@ -33,9 +33,9 @@ Public Class ServoOnDlg
                 RegValue(0) = RegValue(0) And 251
             End If
 
-            ' Byte.Parse throws if the value exceeds 255. A failed write is reported, but the
+            ' CByte throws if the value exceeds 255. A failed write is reported, but the
             ' remaining axes still run.
-            Err = P1240MotDO(gCurrentBoard, 1, Byte.Parse(RegValue(0)))
+            Err = P1240MotDO(gCurrentBoard, 1, CByte(RegValue(0)))
             If (Err <> 0) Then
                 Call ShowError(Err)
             End If
@@ -43,7 +43,7 @@ Public Class ServoOnDlg
         End If
 
         If (checkBox_YAxis.Checked) Then
-            Err = P1240MotRdReg(gCurrentBoard, 2, UShort.Parse(534), RegValue(1))
+            Err = P1240MotRdReg(gCurrentBoard, 2, 534, RegValue(1))
             If (Err <> 0) Then
                 Call ShowError(Err)
                 Exit Sub
@@ -54,7 +54,7 @@ Public Class ServoOnDlg
                 RegValue(1) = RegValue(1) And 251
             End If
 
-            Err = P1240MotDO(gCurrentBoard, 2, Byte.Parse(RegValue(1)))
+            Err = P1240MotDO(gCurrentBoard, 2, CByte(RegValue(1)))
             If (Err <> 0) Then
                 Call ShowError(Err)
             End If
@@ -62,7 +62,7 @@ Public Class ServoOnDlg
         End If
 
         If (checkBox_ZAxis.Checked) Then
-            Err = P1240MotRdReg(gCurrentBoard, 4, UShort.Parse(534), RegValue(2))
+            Err = P1240MotRdReg(gCurrentBoard, 4, 534, RegValue(2))
             If (Err <> 0) Then
                 Call ShowError(Err)
                 Exit Sub
@@ -73,14 +73,14 @@ Public Class ServoOnDlg
                 RegValue(2) = RegValue(2) And 251
             End If
 
-            Err = P1240MotDO(gCurrentBoard, 4, Byte.Parse(RegValue(2)))
+            Err = P1240MotDO(gCurrentBoard, 4, CByte(RegValue(2)))
             If (Err <> 0) Then
                 Call ShowError(Err)
             End If
         End If
 
         If (checkBox_UAxis.Checked) Then
-            Err = P1240MotRdReg(gCurrentBoard, 8, UShort.Parse(534), RegValue(3))
+            Err = P1240MotRdReg(gCurrentBoard, 8, 534, RegValue(3))
             If (Err <> 0) Then
                 Call ShowError(Err)
                 Exit Sub
@@ -91,7 +91,7 @@ Public Class ServoOnDlg
                 RegValue(3) = RegValue(3) And 251
             End If
 
-            Err = P1240MotDO(gCurrentBoard, 8, Byte.Parse(RegValue(3)))
+            Err = P1240MotDO(gCurrentBoard, 8, CByte(RegValue(3)))
             If (Err <> 0) Then
                 Call ShowError(Err)
             End If

@@ -52,13 +52,13 @@ Public Class ContinueDriveDlg
             Timer1.Enabled = True
 
             ' Only axis 0 gets these speed and preset values.
-            ErrCode = P1240MotAxisParaSet(CurrentBoard, AxisNum, IOSetting, UInteger.Parse(Speed), UInteger.Parse(Acc), UInteger.Parse(Dec), UInteger.Parse(PresetPos), UInteger.Parse(PresetNeg))
+            ErrCode = P1240MotAxisParaSet(CurrentBoard, AxisNum, IOSetting, Speed, Acc, Dec, PresetPos, PresetNeg)
             If (ErrCode <> 0) Then
                 ShowError(ErrCode)
             End If
 
             'Enables the continue drive and clearing the buffer .
-            ErrCode = P1240InitialContiBuf(CurrentBoard, UInteger.Parse(10))
+            ErrCode = P1240InitialContiBuf(CurrentBoard, 10)
             If ErrCode <> 0 Then
                 ShowError(ErrCode)
             End If
@@ -130,17 +130,17 @@ Public Class ContinueDriveDlg
         ' Accw. Any other index leaves wCommand unassigned.
         Select Case iCmd
             Case 0
-                ContiDriveBuf.wCommand = UShort.Parse(48)
+                ContiDriveBuf.wCommand = 48
             Case 1
-                ContiDriveBuf.wCommand = UShort.Parse(49)
+                ContiDriveBuf.wCommand = 49
             Case 2
-                ContiDriveBuf.wCommand = UShort.Parse(50)
+                ContiDriveBuf.wCommand = 50
             Case 3
-                ContiDriveBuf.wCommand = UShort.Parse(308)
+                ContiDriveBuf.wCommand = 308
         End Select
 
         'Set the continue drive data on board.
-        ErrCode = P1240SetContiData(CurrentBoard, ContiDriveBuf, UInteger.Parse(iCount))
+        ErrCode = P1240SetContiData(CurrentBoard, ContiDriveBuf, iCount)
         If ErrCode <> 0 Then
             ShowError(ErrCode)
             Exit Sub
@@ -268,7 +268,7 @@ Public Class ContinueDriveDlg
 
         'Read position of all axis and updata the caption
         ErrCode = P1240MotRdMutiReg(CurrentBoard, _
-                               15, UShort.Parse(257), _
+                               15, 257, _
                                LogicalPos(0), LogicalPos(1), LogicalPos(2), LogicalPos(3))
         ' On a failed read the boxes keep their last values.
         If ErrCode = 0 Then

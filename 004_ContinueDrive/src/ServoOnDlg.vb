@@ -18,7 +18,7 @@ Public Class ServoOnDlg
         If checkBox_XAxis.Checked = True Then
             ' A failed read exits with the dialog still open and skips later axes; a failed write
             ' only reports and goes on.
-            i_Return = P1240MotRdReg(gCurrentBoard, 1, UShort.Parse(&H216), ai_Data(0))
+            i_Return = P1240MotRdReg(gCurrentBoard, 1, &H216, ai_Data(0))
             If i_Return <> 0 Then
                 ShowError(i_Return)
                 Exit Sub
@@ -32,15 +32,15 @@ Public Class ServoOnDlg
                 ai_Data(0) = ai_Data(0) And &HFB
             End If
 
-            ' Byte.Parse throws unless the value lies in 0 to 255.
-            i_Return = P1240MotDO(gCurrentBoard, 1, Byte.Parse(ai_Data(0)))
+            ' CByte throws unless the value lies in 0 to 255.
+            i_Return = P1240MotDO(gCurrentBoard, 1, CByte(ai_Data(0)))
             If i_Return <> 0 Then
                 ShowError(i_Return)
             End If
         End If
 
         If checkBox_YAxis.Checked = True Then
-            i_Return = P1240MotRdReg(gCurrentBoard, 2, UShort.Parse(&H216), ai_Data(1))
+            i_Return = P1240MotRdReg(gCurrentBoard, 2, &H216, ai_Data(1))
             If i_Return <> 0 Then
                 ShowError(i_Return)
                 Exit Sub
@@ -52,14 +52,14 @@ Public Class ServoOnDlg
                 ai_Data(1) = ai_Data(1) And &HFB
             End If
 
-            i_Return = P1240MotDO(gCurrentBoard, 2, Byte.Parse(ai_Data(1)))
+            i_Return = P1240MotDO(gCurrentBoard, 2, CByte(ai_Data(1)))
             If i_Return <> 0 Then
                 ShowError(i_Return)
             End If
         End If
 
         If checkBox_ZAxis.Checked = True Then
-            i_Return = P1240MotRdReg(gCurrentBoard, 4, UShort.Parse(&H216), ai_Data(2))
+            i_Return = P1240MotRdReg(gCurrentBoard, 4, &H216, ai_Data(2))
             If i_Return <> 0 Then
                 ShowError(i_Return)
                 Exit Sub
@@ -71,14 +71,14 @@ Public Class ServoOnDlg
                 ai_Data(2) = ai_Data(2) And &HFB
             End If
 
-            i_Return = P1240MotDO(gCurrentBoard, 4, Byte.Parse(ai_Data(2)))
+            i_Return = P1240MotDO(gCurrentBoard, 4, CByte(ai_Data(2)))
             If i_Return <> 0 Then
                 ShowError(i_Return)
             End If
         End If
 
         If checkBox_UAxis.Checked = True Then
-            i_Return = P1240MotRdReg(gCurrentBoard, 8, UShort.Parse(&H216), ai_Data(3))
+            i_Return = P1240MotRdReg(gCurrentBoard, 8, &H216, ai_Data(3))
             If i_Return <> 0 Then
                 ShowError(i_Return)
                 Exit Sub
@@ -90,7 +90,7 @@ Public Class ServoOnDlg
                 ai_Data(3) = ai_Data(3) And &HFB
             End If
 
-            i_Return = P1240MotDO(gCurrentBoard, 8, Byte.Parse(ai_Data(3)))
+            i_Return = P1240MotDO(gCurrentBoard, 8, CByte(ai_Data(3)))
             If i_Return <> 0 Then
                 ShowError(i_Return)
             End If
