@@ -228,7 +228,6 @@ Public Class BasicDriveDlg
 
     ' Single axis motion (2 pulse output mode)
     Private Sub btn_Move_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_Move.Click
-        Dim nCnt As Integer
         Dim byCurItem(3) As Integer
 
         ' X axis
@@ -379,7 +378,6 @@ Public Class BasicDriveDlg
     ' CCW Line
     Private Sub btn_CCWLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_CCWLine.Click
         Dim byMode As Byte
-        Dim byAxisNum As Byte
         Dim byAxisArray As Byte
         Dim lOffset1, lOffset2, lOffset3, lOffset4 As Integer
 
@@ -415,7 +413,6 @@ Public Class BasicDriveDlg
     ' CW Line
     Private Sub btn_CWLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btn_CWLine.Click
         Dim byMode As Byte
-        Dim byAxisNum As Byte
         Dim byAxisArray As Byte
         Dim lOffset1, lOffset2, lOffset3, lOffset4 As Integer
 
