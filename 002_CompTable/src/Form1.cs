@@ -417,10 +417,10 @@ namespace CompTable
 			
 
 			int RetVal=0;
-			string ErrCode, ErrMsg;
+			string ErrMsg;
 
-			uint SVignal0 = 0, SDInput0=0, SAlarm0=0, SLimit0=0;
-			uint DVignal1 = 0, DDInput1=0, DAlarm1=0, DLimit1=0;
+			uint XSV = 0, YSV=0, ZSV=0, USV=0;
+			uint XDV = 0, YDV=0, ZDV=0, UDV=0;
 
 			// The selected index is used directly as the board number.
 			Global.gCurrentBoard = (byte) comb_SelectBoard.SelectedIndex;
@@ -432,8 +432,7 @@ namespace CompTable
 				Global.ShowError(RetVal);
 				return;
 			}
-			ErrCode=Global.gCurrentBoard.ToString();
-			ErrMsg="Open Board "+ErrCode +" Successfully";
+			ErrMsg="Open Board "+Global.gCurrentBoard +" Successfully";
 			MessageBox.Show(ErrMsg,"BasicDrive");
 		
 			//設定旗標
@@ -474,24 +473,22 @@ namespace CompTable
 
 
 			// Read t_SA, t_DV, t_SV, t_LV   register
-			RetVal= (int) P1240.P1240MotRdMutiReg (Global.gCurrentBoard , 15, 769, ref SVignal0,  ref SDInput0,  ref  SAlarm0 ,  ref SLimit0 ) ;
+			RetVal= P1240.P1240MotRdMutiReg (Global.gCurrentBoard , 15, 769, ref XSV,  ref YSV,  ref  ZSV ,  ref USV ) ;
 
 			if(RetVal!=0)
 			{
 				Global.ShowError(RetVal);
 				return;
 			}
-			ErrCode= SVignal0.ToString();
-			textBox_XSV.Text =ErrCode;
-			RetVal= (int) P1240.P1240MotRdMutiReg (Global.gCurrentBoard , 15, 770, ref DVignal1,  ref DDInput1,  ref  DAlarm1 ,  ref DLimit1 ) ;
+			textBox_XSV.Text =XSV.ToString();
+			RetVal= P1240.P1240MotRdMutiReg (Global.gCurrentBoard , 15, 770, ref XDV,  ref YDV,  ref  ZDV ,  ref UDV ) ;
 
 			if(RetVal!=0)
 			{
 				Global.ShowError(RetVal);
 				return;
 			}
-			ErrCode= DVignal1.ToString();
-			textBox_XDV.Text =ErrCode;
+			textBox_XDV.Text =XDV.ToString();
 		}
 
 
@@ -513,7 +510,7 @@ namespace CompTable
 			timer1.Enabled=false;
 			//規範函式傳回值
 			int  RetVal=0;
-			string  ErrCode, ErrMsg;
+			string  ErrMsg;
 
 			//關閉裝置
 			RetVal=PCI1240.P1240.P1240MotDevClose(Global.gCurrentBoard);
@@ -523,8 +520,7 @@ namespace CompTable
 				Global.ShowError(RetVal);
 				return;
 			}
-			ErrCode=Global.gCurrentBoard.ToString();
-			ErrMsg="Close Board "+ErrCode +" Successfully";
+			ErrMsg="Close Board "+Global.gCurrentBoard +" Successfully";
 			MessageBox.Show(ErrMsg,"BasicDrive");
 			
 			//設定旗標
@@ -683,11 +679,10 @@ namespace CompTable
 		{
 			//規範函式傳回值
 			int  RetVal=0;
-			string  PosiStr ;
 			UInt32 Count =0;
-			UInt32 LPCN_F = 0, ZSP_F =0 , ZSP_N =0 , ZSP_D = 0 ;
+			UInt32 XPosi = 0, YPosi =0 , ZPosi =0 , UPosi = 0 ;
 			//Check current position
-			RetVal= P1240.P1240MotRdMutiReg (Global.gCurrentBoard, 15,257, ref  LPCN_F, ref   ZSP_F  , ref  ZSP_N  , ref  ZSP_D );
+			RetVal= P1240.P1240MotRdMutiReg (Global.gCurrentBoard, 15,257, ref  XPosi, ref   YPosi  , ref  ZPosi  , ref  UPosi );
 
 			if(RetVal!=0)
 			{
@@ -695,9 +690,7 @@ namespace CompTable
 				return;
 			}
 			// The register is shown as signed, so a raw value of 0xFFFFFFFF displays as -1.
-			int result = (int) LPCN_F;
-			PosiStr =result.ToString();
-			textBox_XPosi.Text =PosiStr;
+			textBox_XPosi.Text =((int) XPosi).ToString();
 	
 			RetVal= P1240.P1240MotRdReg (Global.gCurrentBoard, 1, 258, ref  Count);
 			// This is the same signed reinterpretation as the position display.
