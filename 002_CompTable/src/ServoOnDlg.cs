@@ -240,10 +240,10 @@ namespace CompTable
 			uint[] data = new uint[4];
 			byte[] writeData= new Byte[4];
 
-			//if the current board is the 16-axis system, the instructions will be returned
+			//if no board is open (board 16), the instructions will be returned
 			if(Global.gCurrentBoard==16)
 			{
-				// On a 16-axis board, the dialog closes without reading or writing the card.
+				// The dialog closes without reading or writing the card.
 				this.Close();
 				return;
 			}
